@@ -1,0 +1,10 @@
+Partial Class dbDataSet
+    Partial Class TimeDataTable
+
+    End Class
+
+    Partial Class workersDataTable
+
+    End Class
+
+End Class
