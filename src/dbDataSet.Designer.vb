@@ -1550,3 +1550,151 @@ Partial Public Class dbDataSet
         End Property
     End Class
 End Class
+
+Namespace dbDataSetTableAdapters
+    
+    '''<summary>
+    '''What the table adapters below share: SQLite, through Mono.Data.Sqlite, stands in for the Access
+    '''engine, on the connection that the dbConnectionString setting names; ? parameters bind by position.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public MustInherit Class SqliteTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Protected ReadOnly Adapter As Global.Mono.Data.Sqlite.SqliteDataAdapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter
+        
+        Friend ReadOnly Connection As Global.Mono.Data.Sqlite.SqliteConnection = New Global.Mono.Data.Sqlite.SqliteConnection(Global.WindowsApplication19.My.MySettings.Default.dbConnectionString)
+        
+        Public Property ClearBeforeFill() As Boolean = true
+        
+        '''<summary>
+        '''A command for Adapter to write rows with: each name is the column whose value fills the ? at its
+        '''place, from the row's Original version where the name begins with Original_.
+        '''</summary>
+        Protected Function NewCommand(ByVal commandText As String, ByVal ParamArray sourceColumns() As String) As Global.Mono.Data.Sqlite.SqliteCommand
+            Dim command As Global.Mono.Data.Sqlite.SqliteCommand = New Global.Mono.Data.Sqlite.SqliteCommand(commandText, Me.Connection)
+            For Each sourceColumn As String In sourceColumns
+                Dim parameter As Global.Mono.Data.Sqlite.SqliteParameter = New Global.Mono.Data.Sqlite.SqliteParameter
+                parameter.SourceColumn = sourceColumn.Replace("Original_", "")
+                If sourceColumn.StartsWith("Original_") Then
+                    parameter.SourceVersion = Global.System.Data.DataRowVersion.Original
+                End If
+                command.Parameters.Add(parameter)
+            Next
+            Return command
+        End Function
+        
+        '''<summary>
+        '''Sets the command's parameters to values, in order; Nothing goes to the database as NULL.
+        '''</summary>
+        Protected Shared Function WithValues(ByVal command As Global.Mono.Data.Sqlite.SqliteCommand, ByVal ParamArray values() As Object) As Global.Mono.Data.Sqlite.SqliteCommand
+            For i As Integer = 0 To values.Length - 1
+                If (command.Parameters.Count = i) Then
+                    command.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter)
+                End If
+                command.Parameters(i).Value = If(values(i), Global.System.DBNull.Value)
+            Next
+            Return command
+        End Function
+        
+        Protected Function FillWith(ByVal dataTable As Global.System.Data.DataTable, ByVal commandText As String, ByVal ParamArray values() As Object) As Integer
+            Me.Adapter.SelectCommand = WithValues(Me.NewCommand(commandText), values)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        Protected Function Execute(ByVal command As Global.Mono.Data.Sqlite.SqliteCommand) As Integer
+            Me.Connection.Open
+            Try 
+                Return command.ExecuteNonQuery
+            Finally
+                Me.Connection.Close
+            End Try
+        End Function
+    End Class
+    
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class workersTableAdapter
+        Inherits SqliteTableAdapter
+        
+        Public Sub New()
+            MyBase.New
+            Me.Adapter.InsertCommand = Me.NewCommand("INSERT INTO workers (WorkerID, WorkerName) VALUES (?, ?)", "WorkerID", "WorkerName")
+            Me.Adapter.UpdateCommand = Me.NewCommand("UPDATE workers SET WorkerID = ?, WorkerName = ? WHERE (WorkerID = ?)", "WorkerID", "WorkerName", "Original_WorkerID")
+            Me.Adapter.DeleteCommand = Me.NewCommand("DELETE FROM workers WHERE (WorkerID = ?)", "Original_WorkerID")
+        End Sub
+        
+        Public Overloads Overridable Function Fill(ByVal dataTable As dbDataSet.workersDataTable) As Integer
+            Return Me.FillWith(dataTable, "SELECT WorkerID, WorkerName FROM workers")
+        End Function
+        
+        Public Overloads Overridable Function Update(ByVal dataTable As dbDataSet.workersDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+    End Class
+    
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class TimeTableAdapter
+        Inherits SqliteTableAdapter
+        
+        Public Sub New()
+            MyBase.New
+            Me.Adapter.InsertCommand = Me.NewCommand("INSERT INTO [Time] (WorkerID, EnterTime, ExitTime, TheDate, Action) VALUES (?, ?, ?, ?, ?)", "WorkerID", "EnterTime", "ExitTime", "TheDate", "Action")
+            Me.Adapter.UpdateCommand = Me.NewCommand("UPDATE [Time] SET WorkerID = ?, EnterTime = ?, ExitTime = ?, TheDate = ?, Action = ? WHERE (ID = ?)", "WorkerID", "EnterTime", "ExitTime", "TheDate", "Action", "Original_ID")
+            Me.Adapter.DeleteCommand = Me.NewCommand("DELETE FROM [Time] WHERE (ID = ?)", "Original_ID")
+        End Sub
+        
+        '''<summary>
+        '''The worker's entries that have no ExitTime yet.
+        '''</summary>
+        Public Overloads Overridable Function GetDataByWorkerID(ByVal WorkerID As Global.System.Nullable(Of Integer)) As dbDataSet.TimeDataTable
+            Dim dataTable As dbDataSet.TimeDataTable = New dbDataSet.TimeDataTable
+            Me.FillWith(dataTable, "SELECT ID, WorkerID, EnterTime, ExitTime, TheDate, Action FROM [Time] WHERE (WorkerID = ?) AND (ExitTime IS NULL)", WorkerID)
+            Return dataTable
+        End Function
+        
+        Public Overloads Overridable Function Update(ByVal dataTable As dbDataSet.TimeDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+        
+        Public Overloads Overridable Function Insert(ByVal WorkerID As Global.System.Nullable(Of Integer), ByVal EnterTime As Global.System.Nullable(Of Date), ByVal ExitTime As Global.System.Nullable(Of Date), ByVal TheDate As Global.System.Nullable(Of Date), ByVal Action As String) As Integer
+            Return Me.Execute(WithValues(Me.Adapter.InsertCommand, WorkerID, EnterTime, ExitTime, TheDate, Action))
+        End Function
+    End Class
+    
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class MinutesPerDayTableAdapter
+        Inherits SqliteTableAdapter
+        
+        Public Overloads Overridable Function FillByWorkerID(ByVal dataTable As dbDataSet.MinutesPerDayDataTable, ByVal WorkerID As Global.System.Nullable(Of Integer)) As Integer
+            Return Me.FillWith(dataTable, "SELECT WorkerID, TheDate, MinutesPerDay FROM MinutesPerDay WHERE (WorkerID = ?)", WorkerID)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Writes a dbDataSet's pending changes through the table adapters: workers first, then Time.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Enum UpdateOrderOption
+            InsertUpdateDelete = 0
+            UpdateInsertDelete = 1
+        End Enum
+        
+        Public Property UpdateOrder() As UpdateOrderOption
+        
+        Public Property BackupDataSetBeforeUpdate() As Boolean
+        
+        Public Property workersTableAdapter() As workersTableAdapter
+        
+        Public Property TimeTableAdapter() As TimeTableAdapter
+        
+        Public Overridable Function UpdateAll(ByVal dataSet As dbDataSet) As Integer
+            Return Me.workersTableAdapter.Update(dataSet.workers) + Me.TimeTableAdapter.Update(dataSet.Time)
+        End Function
+    End Class
+End Namespace

@@ -43,7 +43,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\db.accdb")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/db.sqlite")>  _
         Public ReadOnly Property dbConnectionString() As String
             Get
                 Return CType(Me("dbConnectionString"),String)
