@@ -67,14 +67,14 @@ Partial Class Form1
         '
         'ListBox1
         '
-        Me.ListBox1.DataSource = Me.DbDataSet
-        Me.ListBox1.DisplayMember = "workers.WorkerName"
+        Me.ListBox1.DataSource = Me.WorkersBindingSource
+        Me.ListBox1.DisplayMember = "WorkerName"
         Me.ListBox1.FormattingEnabled = True
         Me.ListBox1.Location = New System.Drawing.Point(20, 11)
         Me.ListBox1.Name = "ListBox1"
         Me.ListBox1.Size = New System.Drawing.Size(167, 212)
         Me.ListBox1.TabIndex = 0
-        Me.ListBox1.ValueMember = "workers.WorkerID"
+        Me.ListBox1.ValueMember = "WorkerID"
         '
         'Button1
         '
