@@ -13,7 +13,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' With no worker selected, SelectedValue is Nothing and a null worker ID is passed.
+        If ListBox1.SelectedValue Is Nothing Then MsgBox("Select a worker first") : Exit Sub
         Me.TimeTA.Insert(CType(ListBox1.SelectedValue, Integer?), Now(), Nothing, CType(Now.Date, Date?), Nothing)
         MsgBox("Entry recorded")
 
@@ -24,8 +24,8 @@ Public Class Form1
         'find the correct row in TimeTable
         Dim d As dbDataSet.TimeDataTable
         d = Me.TimeTA.GetDataByWorkerID(CType(ListBox1.SelectedValue, Integer?))
-        ' Only the first returned row is changed; if this worker has no recorded entry, Rows(0)
-        ' throws.
+        ' Only the first returned row is changed.
+        If d.Rows.Count = 0 Then MsgBox("No open entry for the selected worker") : Exit Sub
         d.Rows(0).BeginEdit()
         d.Rows(0).Item("Action") = ThisAction
         d.Rows(0).Item("ExitTime") = Now()
