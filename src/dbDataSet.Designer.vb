@@ -1563,7 +1563,7 @@ Namespace dbDataSetTableAdapters
         
         Protected ReadOnly Adapter As Global.Mono.Data.Sqlite.SqliteDataAdapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter
         
-        Friend ReadOnly Connection As Global.Mono.Data.Sqlite.SqliteConnection = New Global.Mono.Data.Sqlite.SqliteConnection(Global.WindowsApplication19.My.MySettings.Default.dbConnectionString)
+        Private ReadOnly Connection As Global.Mono.Data.Sqlite.SqliteConnection = New Global.Mono.Data.Sqlite.SqliteConnection(Global.WindowsApplication19.My.MySettings.Default.dbConnectionString)
         
         Public Property ClearBeforeFill() As Boolean = true
         
@@ -1585,7 +1585,7 @@ Namespace dbDataSetTableAdapters
         End Function
         
         '''<summary>
-        '''Sets the command's parameters to values, in order; Nothing goes to the database as NULL.
+        '''Sets the command's parameters to values, in order, adding those it lacks; Nothing goes to the database as NULL.
         '''</summary>
         Protected Shared Function WithValues(ByVal command As Global.Mono.Data.Sqlite.SqliteCommand, ByVal ParamArray values() As Object) As Global.Mono.Data.Sqlite.SqliteCommand
             For i As Integer = 0 To values.Length - 1
