@@ -14,7 +14,7 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If ListBox1.SelectedValue Is Nothing Then MsgBox("Select a worker first") : Exit Sub
-        Me.TimeTA.Insert(CType(ListBox1.SelectedValue, Integer?), Now(), Nothing, CType(Now.Date, Date?), Nothing)
+        Me.TimeTA.Insert(CType(ListBox1.SelectedValue, Integer?), Now(), Nothing, Now.Date, Nothing)
         MsgBox("Entry recorded")
 
     End Sub
